@@ -127,7 +127,7 @@ Public Class BuyScripter
             PW1 = "buy ump45; "
         End If
         If cbosw1.SelectedItem = "P90" Then
-            PW1 = "buy p901; "
+            PW1 = "buy p90; "
         End If
         If cbosw1.SelectedItem = "Galil" Then
             PW1 = "buy galil; "
@@ -617,7 +617,7 @@ Public Class BuyScripter
             PW1 = "buy ump45; "
         End If
         If cbosw1.SelectedItem = "P90" Then
-            PW1 = "buy p901; "
+            PW1 = "buy p90; "
         End If
         If cbosw1.SelectedItem = "Galil" Then
             PW1 = "buy galil; "

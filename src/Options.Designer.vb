@@ -227,7 +227,6 @@ Partial Class Options
         Me.cbofunction.Name = "cbofunction"
         Me.cbofunction.Size = New System.Drawing.Size(121, 21)
         Me.cbofunction.TabIndex = 0
-        Me.cbofunction.Text = "None"
         '
         'GroupBox5
         '
