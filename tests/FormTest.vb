@@ -73,9 +73,9 @@ Public MustInherit Class FormTest
     ''' True when no closing brace, outside // comments, comes before its opening one and every
     ''' block is closed at the end.
     ''' </summary>
-    Protected Shared Function Balanced(ByVal keyValues As String) As Boolean
+    Protected Shared Function Balanced(ByVal keyValues As IEnumerable(Of String)) As Boolean
         Dim depth = 0
-        For Each line In keyValues.Split({vbCrLf, vbLf}, StringSplitOptions.None)
+        For Each line In keyValues
             Dim comment = line.IndexOf("//")
             For Each c In If(comment < 0, line, line.Substring(0, comment))
                 If c = "{"c Then depth += 1
