@@ -27,9 +27,21 @@ Public Class Console_Fix
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
+        ' Nothing picked, a typed key or a blank line of the list gives no key name to bind.
+        If box1.SelectedItem = "" Then
+            MsgBox("Select a key from the list first!", MsgBoxStyle.Exclamation, "Select Key")
+            Exit Sub
+        End If
+
         Dim console As String
 
         console = ReadTextFile(My.Settings.cstrikefolder & "/cstrike/cfg/autoexec.cfg")
+        ' A missing autoexec.cfg reads as Nothing and a new one is written; one that exists but
+        ' can't be read is left as it is.
+        If console Is Nothing AndAlso File.Exists(My.Settings.cstrikefolder & "/cstrike/cfg/autoexec.cfg") Then
+            MsgBox(txt1.Text, MsgBoxStyle.Exclamation, "Read Error")
+            Exit Sub
+        End If
 
         ' txt1 holds exactly what gets written to disk: a header, the old content, then the bind
         ' line.

@@ -26,6 +26,7 @@ Public Class Options
         ' The stored folder is joined with "/cstrike/cfg/...", so it is expected without a
         ' trailing separator, as the folder browser returns it.
         originalbackup = ReadTextFile(My.Settings.cstrikefolder & "/cstrike/cfg/autoexec.cfg")
+        If originalbackup Is Nothing Then Exit Sub
         txt1.Text = originalbackup
         Try
             Dim sFilePath As String = My.Settings.cstrikefolder & "/cstrike/cfg/Copy_Original_autoexec.cfg"
@@ -36,6 +37,7 @@ Public Class Options
             MsgBox("A back-up of your original autoexec.cfg is made!", MsgBoxStyle.OkOnly, "Back-Up")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Read Error")
+            Exit Sub
         End Try
         ' Setting this to "1" is what enables the Write button on later loads; the designer leaves
         ' it disabled.
@@ -69,7 +71,7 @@ Public Class Options
     End Function
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        browse1.ShowDialog()
+        If browse1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         ' The chosen folder is stored at once, before Save is pressed.
         txtcstrike.Text = browse1.SelectedPath
         My.Settings.cstrikefolder = txtcstrike.Text
@@ -81,6 +83,7 @@ Public Class Options
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim writebackup As String
         writebackup = ReadTextFile(My.Settings.cstrikefolder & "/cstrike/cfg/Copy_Original_autoexec.cfg")
+        If writebackup Is Nothing Then Exit Sub
         txt11.Text = writebackup
         Try
             Dim sFilePath As String = My.Settings.cstrikefolder & "/cstrike/cfg/autoexec.cfg"

@@ -29,9 +29,8 @@ Public Class voice_spammer
         IO.File.Copy(eruit, erin & "\voice_input.wav", True)
     End Sub
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' SelectedItem is Nothing when a key is typed instead of picked, and the bind then gets an
-        ' empty key name.
-        Dim tekst = cbokey.SelectedItem
+        ' Text holds the key whether it is picked from the list or typed.
+        Dim tekst = cbokey.Text
         txtcodeg.Text = "bind " & My.Settings.vbquote & tekst & My.Settings.vbquote & " " & My.Settings.vbquote & "ToggleSound" & My.Settings.vbquote & vbNewLine & "echo " & My.Settings.vbquote & "Press " & tekst & " to play the .wav file" & My.Settings.vbquote
         ' The fixed header text always comes before the bind lines.
         txtcode.Text = txtcodeboven.Text & vbNewLine & txtcodeg.Text
@@ -62,12 +61,13 @@ Public Class voice_spammer
         If My.Settings.miceerst = "" Then cmdactivate.Visible = True
     End Sub
     Private Sub cmdactivate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdactivate.Click
-        ' The flag is stored before the write, so the activation button is not offered again even
-        ' if writing autoexec.cfg fails.
-        My.Settings.miceerst = "....."
-        ' On a read failure ReadTextFile returns Nothing, which concatenates as empty text, so
-        ' autoexec.cfg is rewritten holding only the exec line.
+        ' A missing autoexec.cfg reads as Nothing, which concatenates as empty text, so a new one
+        ' holds only the exec line; one that exists but can't be read is left as it is.
         Dim configtekst = ReadTextFile(My.Settings.cstrikefolder & "/cstrike/cfg/autoexec.cfg")
+        If configtekst Is Nothing AndAlso IO.File.Exists(My.Settings.cstrikefolder & "/cstrike/cfg/autoexec.cfg") Then
+            MsgBox("Unable to read autoexec.cfg", MsgBoxStyle.Exclamation, "Read Error")
+            Exit Sub
+        End If
         txtconfig.Text = configtekst & vbNewLine & "exec music.cfg"
         Try
             Dim filename As String
@@ -79,7 +79,10 @@ Public Class voice_spammer
 
         Catch vError As Exception
             MsgBox(vError.Message, MsgBoxStyle.Exclamation, "Read Error")
+            Exit Sub
         End Try
+        ' The flag is stored only after the write, so a failed activation is offered again.
+        My.Settings.miceerst = "....."
         cmdactivate.Visible = False
     End Sub
 End Class

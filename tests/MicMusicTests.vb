@@ -20,6 +20,16 @@ Public Class MicMusicTests
     End Sub
 
     <Fact>
+    Public Sub ActivateKeepsAnAutoexecThatCannotBeRead()
+        My.Settings.miceerst = ""
+        Show(Form)
+        Using File.Open(Path.Combine(Game, "cstrike/cfg/autoexec.cfg"), FileMode.Open, FileAccess.Read, FileShare.Write)
+            Assert.Equal({"Read Error"}, Click(Form.cmdactivate))
+        End Using
+        Assert.Equal("exec old.cfg", Text("cstrike/cfg/autoexec.cfg"))
+    End Sub
+
+    <Fact>
     Public Sub FilePlaysTheChosenWavAndCopiesItToVoiceInput()
         ' One second of a 440 Hz tone, 11025 Hz 16 bit mono, as the game reads voice_input.wav.
         Dim wav = Path.Combine(Game, "tone.wav")
@@ -48,6 +58,9 @@ Public Class MicMusicTests
         Assert.Equal(Form.txtcodeboven.Lines, music.Take(music.Length - 2))
         Assert.Contains(music, Function(line) line.StartsWith("alias ToggleSound "))
         Assert.Equal({"bind ""downarrow"" ""ToggleSound""", "echo ""Press downarrow to play the .wav file"""}, music.Skip(music.Length - 2))
+        Form.cbokey.Text = "kp_multiply"
+        Click(Form.Button3)
+        Assert.Equal("echo ""Press kp_multiply to play the .wav file""", Lines("cstrike/cfg/music.cfg").Last())
     End Sub
 
     <Fact>

@@ -39,17 +39,21 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
-    Public Sub BackUpWithoutAutoexecShowsTheReadError()
+    Public Sub BackUpWithoutAutoexecShowsTheReadErrorAndKeepsTheEarlierBackUp()
         File.Delete(Path.Combine(Game, "cstrike/cfg/autoexec.cfg"))
+        File.WriteAllText(Path.Combine(Game, "cstrike/cfg/Copy_Original_autoexec.cfg"), "exec backup.cfg")
         Show(My.Forms.Options)
-        Assert.Contains("Setting!", Click(My.Forms.Options.Button4))
+        Assert.Equal({"Setting!"}, Click(My.Forms.Options.Button4))
+        Assert.Equal("exec backup.cfg", Text("cstrike/cfg/Copy_Original_autoexec.cfg"))
     End Sub
 
     <Fact>
-    Public Sub WriteReplacesAutoexecWithTheBackUp()
-        File.WriteAllText(Path.Combine(Game, "cstrike/cfg/Copy_Original_autoexec.cfg"), "exec backup.cfg")
+    Public Sub WriteReplacesAutoexecWithTheBackUpAndKeepsItWithoutOne()
         My.Settings.backup = "1"
         Show(My.Forms.Options)
+        Assert.Equal({"Setting!"}, Click(My.Forms.Options.Button3))
+        Assert.Equal("exec old.cfg", Text("cstrike/cfg/autoexec.cfg"))
+        File.WriteAllText(Path.Combine(Game, "cstrike/cfg/Copy_Original_autoexec.cfg"), "exec backup.cfg")
         Click(My.Forms.Options.Button3)
         Assert.Equal("exec backup.cfg", Text("cstrike/cfg/autoexec.cfg"))
     End Sub
