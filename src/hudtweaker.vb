@@ -13,7 +13,7 @@ Public Class hudtweaker
         ' Color keeps the last accepted colour, so cancelling writes that colour again. Before any
         ' pick it is black, giving "0 0 0 225".
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
@@ -21,7 +21,6 @@ Public Class hudtweaker
         ' use 255. Picking orange gives "255 175 0 225".
         A = "225"
         Combined = R & " " & G & " " & B & " " & A
-        Text = Combined
         txtmaincolor.Text = Combined
         ' The preview label shows the last colour picked for any element, without alpha.
         lblfont.ForeColor = colordialog1.Color
@@ -29,250 +28,231 @@ Public Class hudtweaker
     End Sub
     Private Sub cmdmaxhealth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdmaxhealth.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
         Combined = R & " " & G & " " & B & " " & A
-        Text = Combined
         txtmaxhealth.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdnormalhealth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdnormalhealth.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
         Combined = R & " " & G & " " & B & " " & A
-        Text = Combined
         txtnormalhealth.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdminhealth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdminhealth.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
         Combined = R & " " & G & " " & B & " " & A
-        Text = Combined
         txtminhealth.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdhealthflash_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdhealthflash.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txthealthflash.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txthealthflash.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdmoneyplus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdmoneyplus.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txtmoneyplus.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txtmoneyplus.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdmoneyminus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdmoneyminus.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txtmoneyminus.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txtmoneyminus.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdbuyzone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdbuyzone.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txtbuyzone.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txtbuyzone.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmddefusebar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddefusebar.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txtdefusebar.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txtdefusebar.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdscenario_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdscenario.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txtscenario.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txtscenario.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdc4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdc4.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txtc4.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txtc4.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdc4flash_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdc4flash.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txtc4flash.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txtc4flash.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdhostages_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdhostages.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txthostages.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txthostages.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmddefuse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddefuse.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txtdefuse.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txtdefuse.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdtimerflash_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdtimerflash.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txttimerflash.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txttimerflash.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdct.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, C, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        C = Text
-        txtct.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txtct.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdt.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txtt.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txtt.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdchat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdchat.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txtchat.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txtchat.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdcslogo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcslogo.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         A = "225"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txtcslogo.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txtcslogo.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
     Private Sub cmdsourcelogo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsourcelogo.Click
         colordialog1.ShowDialog()
-        Dim R, G, B, Combined, A, Text As Object
+        Dim R, G, B, Combined, A As String
         R = colordialog1.Color.R.ToString()
         G = colordialog1.Color.G.ToString()
         B = colordialog1.Color.B.ToString()
         ' The source logo gets alpha 80, matching its load default "255 255 255 80". Every other
         ' pick uses 225.
         A = "80"
-        Text = R & " " & G & " " & B & " " & A
-        Combined = Text
-        txtsourcelogo.Text = Text
+        Combined = R & " " & G & " " & B & " " & A
+        txtsourcelogo.Text = Combined
         lblfont.ForeColor = colordialog1.Color
         lblfont.Visible = True
     End Sub
@@ -308,11 +288,6 @@ Public Class hudtweaker
     ''' text boxes hold. Each value is expected to be four numbers "R G B A".
     ''' </summary>
     Private Sub cmdApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdApply.Click
-        ' ///////////VARIABELEN/////////////
-        Dim boven, midden, onder As Object
-
-        ' ///////////////////////////////////////////////////////////////////////
-        
         '///////////////GEDEEELTE ZODAT HET AAN DE USER GE-update-T wordt //////////
         Me.txtcodemidden.Text = "" & My.Settings.vbquote & "HudColor" & My.Settings.vbquote & "     " & My.Settings.vbquote & txtmaincolor.Text & My.Settings.vbquote & vbCrLf & _
         "" & My.Settings.vbquote & "HudMaxHealthColor" & My.Settings.vbquote & "     " & My.Settings.vbquote & txtmaxhealth.Text & My.Settings.vbquote & vbCrLf & _
@@ -335,10 +310,6 @@ Public Class hudtweaker
         "" & My.Settings.vbquote & "SourceLogoColor" & My.Settings.vbquote & "     " & My.Settings.vbquote & txtsourcelogo.Text & My.Settings.vbquote & vbCrLf & _
          "" & My.Settings.vbquote & "ChatColor" & My.Settings.vbquote & "     " & My.Settings.vbquote & txtchat.Text & My.Settings.vbquote
 
-
-        boven = Me.txtcodeboven.Text
-        midden = Me.txtcodemidden.Text
-        onder = Me.txtcodeonder.Text
 
         ' The header opens the Scheme and Colors blocks, so the colour lines must come straight
         ' after it. The font lines and the second tail block follow the main tail. The colour
@@ -367,7 +338,7 @@ Public Class hudtweaker
         fontdialog.ShowDialog()
         ' If the dialog is cancelled, Font keeps its previous value (at first the 27.75 pt font
         ' set in the designer), and the fields below are filled from that.
-        lblfont.Font = fontdialog.Font()
+        lblfont.Font = fontdialog.Font
         lblfont.Visible = True
         txt1.Text = fontdialog.Font.Name
         ' The size is the point size turned into text, so 27.75 stays "27.75". The decimal
