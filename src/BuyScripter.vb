@@ -30,30 +30,30 @@ Public Class BuyScripter
     ''' </summary>
     Private Sub cmdgenerate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdgenerate.Click
 
-        Dim nopw As String
+        Dim pw As String
         ' Each If chain is independent and compares the selected item text exactly, so these
         ' strings must match the designer Items entries. If nothing matches, the string stays
         ' Nothing, which joins as empty, and the price keeps the Integer default of 0.
         If cbopw1.SelectedItem = "- None -" Then
-            nopw = ""
+            pw = ""
         End If
         If cbopw1.SelectedItem = "Glock" Then
-            nopw = "buy glock; "
+            pw = "buy glock; "
         End If
         If cbopw1.SelectedItem = "USP" Then
-            nopw = "buy usp; "
+            pw = "buy usp; "
         End If
         If cbopw1.SelectedItem = "P228" Then
-            nopw = "buy p228; "
+            pw = "buy p228; "
         End If
         If cbopw1.SelectedItem = "Desert Eagle" Then
-            nopw = "buy deagle; "
+            pw = "buy deagle; "
         End If
         If cbopw1.SelectedItem = "Dual Elites" Then
-            nopw = "buy elite; "
+            pw = "buy elite; "
         End If
         If cbopw1.SelectedItem = "Five-Seven" Then
-            nopw = "buy fiveseven; "
+            pw = "buy fiveseven; "
         End If
 
         ' Prices are kept apart from the buy tokens. Adding a weapon means adding it to both
@@ -303,26 +303,25 @@ Public Class BuyScripter
         End If
 
 
-        Dim bpo As String
+        Dim bsa As String
         If Me.ckbsammo.Checked Then
-            bpo = "buy secammo; "
+            bsa = "buy secammo; "
         Else
-            bpo = ""
+            bsa = ""
         End If
 
-        Dim bfl As String
+        Dim bfl1 As String
         If Me.ckbflash1.Checked Then
             ' Both flashbang boxes emit the same token, so checking both buys two at 200 each, 400
             ' in total.
-            bfl = "buy flashbang; "
+            bfl1 = "buy flashbang; "
         Else
-            bfl = ""
+            bfl1 = ""
         End If
         Dim bfl1price As Integer
         ' With the box unchecked the price keeps the Integer default of 0.
         If Me.ckbflash1.Checked Then
             bfl1price = 200
-        Else
         End If
 
         Dim bfl2 As String
@@ -334,7 +333,6 @@ Public Class BuyScripter
         Dim bfl2price As Integer
         If Me.ckbflash2.Checked Then
             bfl2price = 200
-        Else
         End If
 
         Dim bhe As String
@@ -346,7 +344,6 @@ Public Class BuyScripter
         Dim bheprice As Integer
         If Me.ckbhe.Checked Then
             bheprice = 300
-        Else
         End If
 
         Dim bsm As String
@@ -358,7 +355,6 @@ Public Class BuyScripter
         Dim bsmprice As Integer
         If Me.ckbsmoke.Checked Then
             bsmprice = 300
-        Else
         End If
 
         Dim bnv As String
@@ -370,7 +366,6 @@ Public Class BuyScripter
         Dim bnvprice As Integer
         If Me.ckbnightvision.Checked Then
             bnvprice = 1250
-        Else
         End If
 
         Dim bdk As String
@@ -382,7 +377,6 @@ Public Class BuyScripter
         Dim bdkprice As Integer
         If Me.ckbdefuse.Checked Then
             bdkprice = 200
-        Else
         End If
 
         Dim ba As String
@@ -410,7 +404,7 @@ Public Class BuyScripter
 
         Dim extra As String
         ' The ammo tokens carry no price; this note stands in for them on the price line.
-        If bpa = "" And bpo = "" Then extra = "" Else extra = "And extra money for extra ammunition!"
+        If bpa = "" And bsa = "" Then extra = "" Else extra = "And extra money for extra ammunition!"
 
         Dim twee As String
         Dim vier As String
@@ -445,11 +439,11 @@ Public Class BuyScripter
             psw1 = cbosw1.SelectedItem & vier
         End If
 
-        Dim ps2w2 As String
+        Dim psw2 As String
         If cbosw2.SelectedItem = "- None -" Then
-            ps2w2 = ""
+            psw2 = ""
         Else
-            ps2w2 = cbosw2.SelectedItem & " - "
+            psw2 = cbosw2.SelectedItem & " - "
         End If
         ' An unchecked item leaves its text as Nothing, which joins as an empty string.
         Dim bfl1txt As String
@@ -485,14 +479,14 @@ Public Class BuyScripter
 
         If Me.rbauto.Checked Then
             ' With Glock, AK47 and Smoke chosen this gives "- Glock - AK47 - Smoke - ".
-            Me.txtsay.Text = "- " & pws & secws & psw1 & ps2w2 & bfl1txt & bfl2txt & bhetxt & bsmtxt & bnvtxt & bdktxt & batxt
+            Me.txtsay.Text = "- " & pws & secws & psw1 & psw2 & bfl1txt & bfl2txt & bhetxt & bsmtxt & bnvtxt & bdktxt & batxt
         End If
 
         ' The layout is bind, the key wrapped in My.Settings.vbquote, a space, then all buy tokens
         ' wrapped in My.Settings.vbquote. Every token ends in "; ", so the list keeps a trailing
         ' separator before the closing quote. The order here sets the buy order: pistols,
         ' primaries, ammo, grenades, gear, armour.
-        txtline.Text = "bind " + My.Settings.vbquote + cbokey.SelectedItem + My.Settings.vbquote + " " + My.Settings.vbquote + nopw + secw + PW1 + PW2 + bpa + bpo + bfl + bfl2 + bhe + bsm + bnv + bdk + ba + My.Settings.vbquote
+        txtline.Text = "bind " + My.Settings.vbquote + cbokey.SelectedItem + My.Settings.vbquote + " " + My.Settings.vbquote + pw + secw + PW1 + PW2 + bpa + bsa + bfl1 + bfl2 + bhe + bsm + bnv + bdk + ba + My.Settings.vbquote
         ' The integers are summed before being joined to the text, because + binds tighter than &.
         ' Glock 400, AK47 2500 and Kalver & Helmet 1000 give "$3900 " and then the extra note.
         ' Ammunition adds no amount; it only sets that note.
@@ -507,7 +501,7 @@ Public Class BuyScripter
     ''' </summary>
     Private Sub cmdgeneratewrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdgeneratewrite.Click
 
-        Dim nopw As String
+        Dim pw As String
         Dim pwprice As Integer
         Dim secw As String
         Dim secwprice As Integer
@@ -516,8 +510,8 @@ Public Class BuyScripter
         Dim PW2 As String
         Dim PW2price As Integer
         Dim bpa As String
-        Dim bpo As String
-        Dim bfl As String
+        Dim bsa As String
+        Dim bfl1 As String
         Dim bfl1price As Integer
         Dim bfl2 As String
         Dim bfl2price As Integer
@@ -533,25 +527,25 @@ Public Class BuyScripter
         Dim baprice As Integer
 
         If cbopw1.SelectedItem = "- None -" Then
-            nopw = ""
+            pw = ""
         End If
         If cbopw1.SelectedItem = "Glock" Then
-            nopw = "buy glock; "
+            pw = "buy glock; "
         End If
         If cbopw1.SelectedItem = "USP" Then
-            nopw = "buy usp; "
+            pw = "buy usp; "
         End If
         If cbopw1.SelectedItem = "P228" Then
-            nopw = "buy p228; "
+            pw = "buy p228; "
         End If
         If cbopw1.SelectedItem = "Desert Eagle" Then
-            nopw = "buy deagle; "
+            pw = "buy deagle; "
         End If
         If cbopw1.SelectedItem = "Dual Elites" Then
-            nopw = "buy elite; "
+            pw = "buy elite; "
         End If
         If cbopw1.SelectedItem = "Five-Seven" Then
-            nopw = "buy fiveseven; "
+            pw = "buy fiveseven; "
         End If
         If cbopw1.SelectedItem = "- None -" Then
             pwprice = 0
@@ -784,18 +778,17 @@ Public Class BuyScripter
             bpa = ""
         End If
         If Me.ckbsammo.Checked Then
-            bpo = "buy secammo; "
+            bsa = "buy secammo; "
         Else
-            bpo = ""
+            bsa = ""
         End If
         If Me.ckbflash1.Checked Then
-            bfl = "buy flashbang; "
+            bfl1 = "buy flashbang; "
         Else
-            bfl = ""
+            bfl1 = ""
         End If
         If Me.ckbflash1.Checked Then
             bfl1price = 200
-        Else
         End If
         If Me.ckbflash2.Checked Then
             bfl2 = "buy flashbang; "
@@ -804,7 +797,6 @@ Public Class BuyScripter
         End If
         If Me.ckbflash2.Checked Then
             bfl2price = 200
-        Else
         End If
         If Me.ckbhe.Checked Then
             bhe = "buy hegrenade; "
@@ -813,7 +805,6 @@ Public Class BuyScripter
         End If
         If Me.ckbhe.Checked Then
             bheprice = 300
-        Else
         End If
         If Me.ckbsmoke.Checked Then
             bsm = "buy smokegrenade; "
@@ -822,7 +813,6 @@ Public Class BuyScripter
         End If
         If Me.ckbsmoke.Checked Then
             bsmprice = 300
-        Else
         End If
         If Me.ckbnightvision.Checked Then
             bnv = "buy nvgs; "
@@ -831,7 +821,6 @@ Public Class BuyScripter
         End If
         If Me.ckbnightvision.Checked Then
             bnvprice = 1250
-        Else
         End If
         If Me.ckbdefuse.Checked Then
             bdk = "buy defuser; "
@@ -840,7 +829,6 @@ Public Class BuyScripter
         End If
         If Me.ckbdefuse.Checked Then
             bdkprice = 200
-        Else
         End If
         If cboarmor.SelectedItem = "- None -" Then
             ba = ""
@@ -863,12 +851,12 @@ Public Class BuyScripter
 
 
         Dim extra As String
-        If bpa = "" And bpo = "" Then extra = "" Else extra = "And extra money for extra ammunition!"
+        If bpa = "" And bsa = "" Then extra = "" Else extra = "And extra money for extra ammunition!"
 
 
         ' These are filled before the file step, so txtline and txtprice show the result even when
         ' the write fails.
-        txtline.Text = "bind " + My.Settings.vbquote + cbokey.SelectedItem + My.Settings.vbquote + " " + My.Settings.vbquote + nopw + secw + PW1 + PW2 + bpa + bpo + bfl + bfl2 + bhe + bsm + bnv + bdk + ba + My.Settings.vbquote
+        txtline.Text = "bind " + My.Settings.vbquote + cbokey.SelectedItem + My.Settings.vbquote + " " + My.Settings.vbquote + pw + secw + PW1 + PW2 + bpa + bsa + bfl1 + bfl2 + bhe + bsm + bnv + bdk + ba + My.Settings.vbquote
         txtprice.Text = "$" & pwprice + secwprice + PW1price + PW2price + bfl1price + bfl2price + bheprice + bsmprice + bnvprice + bdkprice + baprice & " " & extra
 
         If Me.rbniet.Checked Then Me.txtsay.Text = Me.txtsayniet.Text
@@ -901,11 +889,11 @@ Public Class BuyScripter
             psw1 = cbosw1.SelectedItem & vier
         End If
 
-        Dim ps2w2 As String
+        Dim psw2 As String
         If cbosw2.SelectedItem = "- None -" Then
-            ps2w2 = ""
+            psw2 = ""
         Else
-            ps2w2 = cbosw2.SelectedItem & " - "
+            psw2 = cbosw2.SelectedItem & " - "
         End If
         Dim bfl1txt As String
         If Me.ckbflash1.Checked Then
@@ -939,7 +927,7 @@ Public Class BuyScripter
         End If
 
         If Me.rbauto.Checked Then
-            Me.txtsay.Text = "- " + pws & secws & psw1 & ps2w2 & bfl1txt & bfl2txt & bhetxt & bsmtxt & bnvtxt & bdktxt & batxt
+            Me.txtsay.Text = "- " + pws & secws & psw1 & psw2 & bfl1txt & bfl2txt & bhetxt & bsmtxt & bnvtxt & bdktxt & batxt
         End If
 
         Dim teamchat As String
@@ -961,7 +949,7 @@ Public Class BuyScripter
         ' If ReadTextFile failed it returned Nothing, which joins as an empty string. The text is
         ' then a line break followed only by the new bind line. Unlike the bind in txtline, this
         ' one puts escript inside the closing My.Settings.vbquote.
-        txtconfig.Text = sContents1 + vbCrLf & "bind " + My.Settings.vbquote + cbokey.SelectedItem + My.Settings.vbquote + " " + My.Settings.vbquote + nopw + secw + PW1 + PW2 + bpa + bpo + bfl + bfl2 + bhe + bsm + bnv + bdk + ba + escript + My.Settings.vbquote
+        txtconfig.Text = sContents1 + vbCrLf & "bind " + My.Settings.vbquote + cbokey.SelectedItem + My.Settings.vbquote + " " + My.Settings.vbquote + pw + secw + PW1 + PW2 + bpa + bsa + bfl1 + bfl2 + bhe + bsm + bnv + bdk + ba + escript + My.Settings.vbquote
 
         Dim writer As System.IO.StreamWriter
         Try
