@@ -45,7 +45,7 @@ Public Class Console_Fix
 
         ' txt1 holds exactly what gets written to disk: a header, the old content, then the bind
         ' line.
-        txt1.Text = "// Console Fixed by Solnenix's Cs Tweaker" & vbNewLine & console & vbNewLine & ("Bind ") & My.Settings.vbquote & box1.SelectedItem & My.Settings.vbquote & " " & My.Settings.vbquote & "toggleconsole" & My.Settings.vbquote
+        txt1.Text = "// Console Fixed by Solnenix's Cs Tweaker" & vbNewLine & console & vbNewLine & "Bind " & My.Settings.vbquote & box1.SelectedItem & My.Settings.vbquote & " " & My.Settings.vbquote & "toggleconsole" & My.Settings.vbquote
         txthelp.Text = "You have to restart Counter-Strike Source, after restarting this function will work."
         Try
             Dim appendedFile As String = My.Settings.cstrikefolder & "/cstrike/cfg/autoexec.cfg"

@@ -98,13 +98,13 @@ Public Class Options
     End Sub
 
     Private Sub cbofunction_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbofunction.SelectedIndexChanged
-        My.Settings.function2 = CStr(cbofunction.SelectedItem)
+        My.Settings.function2 = cbofunction.SelectedItem
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' Clearing this setting brings back the Mic Music activation button, as the message
         ' states.
-        My.Settings.miceerst = ("")
+        My.Settings.miceerst = ""
         MsgBox("You can start Mic Music now, and the activation button will appear!", MsgBoxStyle.Exclamation, "Activation")
     End Sub
 

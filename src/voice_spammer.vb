@@ -16,7 +16,6 @@ Public Class voice_spammer
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If open1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         txtpath.Text = open1.FileName
-        Dim eruit = txtpath.Text
         ' A preview plays when the setting is "Yes" or empty; any other value skips it.
         If My.Settings.preview = "Yes" Then
             My.Computer.Audio.Play(txtpath.Text)
@@ -24,9 +23,8 @@ Public Class voice_spammer
         If My.Settings.preview = "" Then
             My.Computer.Audio.Play(txtpath.Text)
         End If
-        Dim erin = My.Settings.cstrikefolder
         ' The copy overwrites any earlier voice_input.wav, so only the last picked file is kept.
-        IO.File.Copy(eruit, erin & "\voice_input.wav", True)
+        IO.File.Copy(txtpath.Text, My.Settings.cstrikefolder & "\voice_input.wav", True)
     End Sub
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Text holds the key whether it is picked from the list or typed.
